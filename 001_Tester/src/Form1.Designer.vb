@@ -133,7 +133,7 @@ Partial Class Form1
         '
         'ProcessAnimation1
         '
-        Me.ProcessAnimation1.Style = CMAnimation.ProcessAnimation.AnimationStyles.HorizontalMarquee
+        Me.ProcessAnimation1.Style = CMAnimation.ProcessAnimation.AnimationStyles.PleaseWait
         '
         'Button6
         '

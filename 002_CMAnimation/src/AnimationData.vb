@@ -77,6 +77,27 @@ Partial Public Class ProcessAnimation
         ''' </summary>
         Public Event CancelClicked(ByVal sender As Object, ByVal e As CancelClickedEventArgs)
 
+        ''' <summary>
+        ''' Starts every property at the value that its ShouldSerialize method or DefaultValue counts
+        ''' as the default, so a new set writes nothing to designer code.
+        ''' </summary>
+        Public Sub New(ByVal name As String)
+            _Name = name
+            _Images = New SortedList(Of Integer, Image)
+            _DialogSize = New Size(128, 64)
+            _AnimationPosition = PositionConstants.MiddleCenter
+            _HeaderPosition = PositionConstants.UpperCenter
+            _MessagePosition = PositionConstants.LowerCenter
+            _CancelPosition = PositionConstants.LowerRight
+            _HeaderTextColor = Color.Black
+            _MessageTextColor = Color.Black
+            _HeaderFont = New System.Drawing.Font("MS Sans Serif", 8.25, FontStyle.Bold, GraphicsUnit.Point)
+            _MessageFont = New System.Drawing.Font("MS Sans Serif", 8.25, FontStyle.Regular, GraphicsUnit.Point)
+            _Speed = 150
+            _Header = "Header Text"
+            _Message = "Message Text"
+        End Sub
+
 
         <Description("Name of the Animation data set"), DefaultValue("AnimationData")> _
         Public Property Name() As String

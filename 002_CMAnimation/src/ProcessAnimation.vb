@@ -4,8 +4,8 @@ Imports System.IO
 Partial Public Class ProcessAnimation
     Inherits System.ComponentModel.Component
     ''' <summary>
-    ''' Show() passes this field as it stands. Only the Style setter fills it, so it stays Nothing
-    ''' until Style is assigned, even though _Style already starts at TransferToServer.
+    ''' Show() passes this field as it stands. Only the Style setter fills it, and New assigns the
+    ''' starting Style, so it starts as the Transfer set.
     ''' </summary>
     Private _AnimationData As AnimationData = Nothing
     Private _Style As AnimationStyles = AnimationStyles.TransferToServer
@@ -208,12 +208,12 @@ Partial Public Class ProcessAnimation
                 Next
             End With
         End With
+        Style = _Style
     End Sub
 
     ''' <summary>
-    ''' Sets the flag that ends the DoWork loop. The flag is reset only after that loop exits. If
-    ''' this is called while no dialog is open, the flag stays True and the next dialog closes at
-    ''' once.
+    ''' Sets the flag that ends the DoWork loop. Show resets it, so a call while no dialog is open
+    ''' does not close the next dialog.
     ''' </summary>
     Public Sub Cancel()
         _Cancel = True
@@ -250,6 +250,16 @@ Partial Public Class ProcessAnimation
         Show(_AnimationData)
     End Sub
     ''' <summary>
+    ''' Shows data's dialog on the worker thread. While a dialog is open, that one stays as it is.
+    ''' </summary>
+    Public Sub Show(ByVal data As AnimationData)
+        If BackgroundWorker1.IsBusy Then Return
+        _Cancel = False
+        _AnimationVisible = True
+        RaiseEvent AnimationVisiblityChanged(Me, New AnimationVisibilityChangedEventArgs(True))
+        BackgroundWorker1.RunWorkerAsync(data)
+    End Sub
+    ''' <summary>
     ''' A value without a Case shows nothing.
     ''' </summary>
     Public Sub Show(ByVal aniStyle As AnimationStyles)
@@ -274,10 +284,11 @@ Partial Public Class ProcessAnimation
     End Sub
     ''' <summary>
     ''' Passes the same arguments on, so a False set by an outside handler reaches the AnimationData
-    ''' that raised the event.
+    ''' that raised the event. A cancel that goes ahead ends the dialog.
     ''' </summary>
     Private Sub AniData_CancelClicked(ByVal sender As Object, ByVal e As CancelClickedEventArgs)
         RaiseEvent CancelClicked(Me, e)
+        If e.Cancel Then Cancel()
     End Sub
 
     ''' <summary>
@@ -297,6 +308,7 @@ Partial Public Class ProcessAnimation
             While Not _Cancel
                 Application.DoEvents()
             End While
+            RemoveHandler data.CancelClicked, AddressOf AniData_CancelClicked
             ' Reset before closing so the component can be shown again.
             _Cancel = False
             .Close()
