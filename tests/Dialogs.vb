@@ -22,6 +22,11 @@ Module Dialogs
         End While
     End Sub
 
+    Sub Pause(ByVal milliseconds As Integer)
+        Dim until As Date = Now.AddMilliseconds(milliseconds)
+        WaitFor(Function() Now > until)
+    End Sub
+
     ''' <summary>
     ''' The animation dialog once it is open and has shown its first frame.
     ''' </summary>

@@ -96,10 +96,7 @@ Public Class ProcessAnimationTests
         Animation.Cancel()
         Animation.Show(ProcessAnimation.AnimationStyles.DeleteFile)
         Dim dialog = OpenDialog()
-        For i As Integer = 1 To 20
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        Next
+        Pause(200)
         Assert.True(Animation.AnimationVisible)
         Assert.False(dialog.IsDisposed)
     End Sub
