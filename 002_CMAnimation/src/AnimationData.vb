@@ -427,6 +427,7 @@ Partial Public Class ProcessAnimation
                     ' Copies this frame's slice at its native pixel size to the frame's top-left
                     ' corner.
                     g.DrawImage(image, 0, 0, New Rectangle((index - 1) * subImageWidth, 0, subImageWidth, subImageHeight), GraphicsUnit.Pixel)
+                    g.Dispose()
                     ' Every pixel that exactly matches transparentColor becomes fully transparent.
                     bmpImage.MakeTransparent(transparentColor)
                     AnimData.Images.Add(index, bmpImage)

@@ -217,21 +217,24 @@ Partial Public Class ProcessAnimation
     ''' </summary>
     Public Sub Cancel()
         _Cancel = True
-        If Not IsNothing(_MyAnimationForm) Then
-            _MyAnimationForm.Cancel()
+        Dim form As AnimationForm = _MyAnimationForm
+        If Not IsNothing(form) Then
+            form.Cancel()
         End If
     End Sub
     ''' <summary>
     ''' Does nothing while no dialog is open; UpdateMessage behaves the same way.
     ''' </summary>
     Public Sub UpdateHeader(ByVal newText As String)
-        If Not IsNothing(_MyAnimationForm) Then
-            _MyAnimationForm.UpdateHeader(newText)
+        Dim form As AnimationForm = _MyAnimationForm
+        If Not IsNothing(form) Then
+            form.UpdateHeader(newText)
         End If
     End Sub
     Public Sub UpdateMessage(ByVal newText As String)
-        If Not IsNothing(_MyAnimationForm) Then
-            _MyAnimationForm.UpdateMessage(newText)
+        Dim form As AnimationForm = _MyAnimationForm
+        If Not IsNothing(form) Then
+            form.UpdateMessage(newText)
         End If
 
     End Sub
@@ -322,12 +325,14 @@ Partial Public Class ProcessAnimation
     Public Event AnimationVisiblityChanged(ByVal sender As Object, ByVal e As AnimationVisibilityChangedEventArgs)
     ''' <summary>
     ''' BackgroundWorker raises this on the thread that started it when that thread has a Windows
-    ''' Forms synchronization context, so handlers can touch controls there.
+    ''' Forms synchronization context, so handlers can touch controls there. An error in DoWork is
+    ''' thrown there too, once the dialog is reported hidden.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 
         _AnimationVisible = False
         RaiseEvent AnimationVisiblityChanged(Me, New AnimationVisibilityChangedEventArgs(False))
+        If Not IsNothing(e.Error) Then Throw New System.Reflection.TargetInvocationException(e.Error)
     End Sub
 
 #Region "Properties"
