@@ -416,7 +416,7 @@ Partial Public Class ProcessAnimation
                 ' 0 divides to infinity, or to NaN for a zero-width strip, and CInt throws
                 ' OverflowException. A negative count skips the loop and gives no frames. 10 px
                 ' over 20 or more frames rounds to 0 px, and the Bitmap constructor then throws.
-                Dim subImageWidth As Integer = CInt(CDbl(image.Width) / CDbl(frameCount))
+                Dim subImageWidth As Integer = CInt(image.Width / frameCount)
                 Dim subImageHeight As Integer = image.Height
 
                 For index As Integer = 1 To frameCount
