@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.Drawing.Imaging
 Partial Public Class ProcessAnimation
     ''' <summary>
     ''' Show(aniStyle) and the Style setter each map a member to one shared data set. A new member

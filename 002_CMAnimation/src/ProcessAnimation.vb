@@ -1,5 +1,4 @@
 Imports System.ComponentModel
-Imports System.IO
 
 Partial Public Class ProcessAnimation
     Inherits System.ComponentModel.Component
