@@ -78,7 +78,7 @@ Partial Public Class ProcessAnimation
 
         ''' <summary>
         ''' Starts every property at the value that its ShouldSerialize method or DefaultValue counts
-        ''' as the default, so a new set writes nothing to designer code.
+        ''' as the default.
         ''' </summary>
         Public Sub New(ByVal name As String)
             _Name = name
