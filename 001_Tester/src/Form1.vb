@@ -3,7 +3,7 @@ Imports CMAnimation
 Public Class Form1
 
     Dim AniData As ProcessAnimation.AnimationData
-    Dim c As Integer = 0
+    Dim Counter As Integer = 0
     ' The built-in sets in the order of AnimationStyles, filled once ProcessAnimation1 has made them.
     Dim StyleSets() As ProcessAnimation.AnimationData
 
@@ -39,8 +39,8 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        c += 1
-        ProcessAnimation1.UpdateMessage(c.ToString)
+        Counter += 1
+        ProcessAnimation1.UpdateMessage(Counter.ToString)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
